@@ -1,0 +1,110 @@
+Imports MySql.Data.MySqlClient
+Imports MySql.Data
+
+Public Class Login
+    Private sqlConnection As MySqlConnection
+    Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
+        'Sub wenn der Login Button gedrückt wurde
+        lbVerbindung.Text = "Verbindung wird aufgebaut"
+        sqlConnection = New MySqlConnection     'Neues Connection Objekt wird erstellt
+        'Die MySQL-Server verbindung wird aufgebaut
+        sqlConnection.ConnectionString = "server=db4free.net;port=3306; user ID=example_user; password=<DB_PASSWORD>; database=klassentreffdb"
+        sqlConnection.Open()
+        Dim dataAdapter As New MySqlDataAdapter
+        Dim command As MySqlCommand
+        Dim dataReader As MySqlDataReader
+
+        Dim mysql_string As String = "SELECT * From Users WHERE Username=@username AND Password=@password;"
+        command = New MySqlCommand()
+        command.Connection = sqlConnection
+        command.CommandText = mysql_string
+        command.Parameters.AddWithValue("@username", UsernameTextBox.Text)
+        command.Parameters.AddWithValue("@password", PasswordTextBox.Text)
+
+        dataAdapter.SelectCommand = command
+        dataReader = command.ExecuteReader
+        If dataReader.HasRows = 0 Then
+            'Verbindung fehlerhaft
+            lbVerbindung.Text = "Fehlerhafte verbindung"
+        Else
+            lbVerbindung.Text = "erfolgreiche Verbindung"
+            fmHaupt.Show()
+            Me.Close()
+        End If
+
+
+    End Sub
+
+    Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Login_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Height = 250
+        lbVerbindung.Text = ""
+    End Sub
+
+    Private Sub bnRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnRegister.Click
+        'Aufklappen des Register Formular
+        If bnRegister.Text = "&registrieren" Then
+            Me.Height = 480
+            bnRegister.Text = "&zuklappen"
+        Else
+            Me.Height = 250
+            bnRegister.Text = "&registrieren"
+        End If
+    End Sub
+
+    Private Sub bnFetigstellen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnFetigstellen.Click
+        'Sub für das Erstellen des Benutzerkontos
+        Dim registerConnection As New MySqlConnection        'Neues Connection Objekt wird erstellt
+        'Die MySQL-Server verbindung wird aufgebaut
+        registerConnection.ConnectionString = "server=db4free.net;port=3306; user ID=example_user; password=<DB_PASSWORD>; database=klassentreffdb"
+        Try
+            registerConnection.Open()
+        Catch myConnectException As MySqlException
+            lbVerbindung.Text = "Error connecting to database"
+            Exit Sub
+        End Try
+
+        Dim dataAdapter As New MySqlDataAdapter
+        Dim mysqlString As String = "SELECT * From Users WHERE Username= @username"
+
+        Dim command As New MySqlCommand()
+        command.Connection = registerConnection
+        command.CommandText = mysqlString
+        command.Parameters.AddWithValue("@username", username.Text)
+
+        dataAdapter.SelectCommand = command
+        Dim dataReader As MySqlDataReader
+
+        dataReader = command.ExecuteReader
+
+        If dataReader.HasRows <> 0 Then
+            lbVerbindung.Text = "Der Benutzer existiert bereits"
+            Exit Sub
+        End If
+
+        If password.Text = "" Then
+            lbVerbindung.Text = "Bitte geben sie ein Password ein!"
+            Exit Sub
+        End If
+        registerConnection.Close()
+
+        registerConnection.Open()
+
+        Dim mySqlDataAdapterInsert As New MySqlDataAdapter
+        Dim mysqlStringInsert As String = "INSERT INTO Users (Username, Password, email) VALUES (@username, @password, @email)"
+
+        command.Connection = registerConnection
+        command.CommandText = mysqlStringInsert
+        command.Parameters.Clear()
+        command.Parameters.AddWithValue("@username", username.Text)
+        command.Parameters.AddWithValue("@password", password.Text)
+        command.Parameters.AddWithValue("@email", email.Text)
+        mySqlDataAdapterInsert.SelectCommand = command
+        dataReader = command.ExecuteReader
+        lbVerbindung.Text = "Der Account wurde angelegt"
+
+    End Sub
+End Class
