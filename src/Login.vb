@@ -8,7 +8,7 @@ Public Class Login
         lbVerbindung.Text = "Verbindung wird aufgebaut"
         sqlConnection = New MySqlConnection     'Neues Connection Objekt wird erstellt
         'Die MySQL-Server verbindung wird aufgebaut
-        sqlConnection.ConnectionString = "server=db4free.net;port=3306; user ID=example_user; password=<DB_PASSWORD>; database=klassentreffdb"
+        sqlConnection.ConnectionString = My.Settings.ConnectionString
         sqlConnection.Open()
         Dim dataAdapter As New MySqlDataAdapter
         Dim command As MySqlCommand
@@ -59,7 +59,7 @@ Public Class Login
         'Sub für das Erstellen des Benutzerkontos
         Dim registerConnection As New MySqlConnection        'Neues Connection Objekt wird erstellt
         'Die MySQL-Server verbindung wird aufgebaut
-        registerConnection.ConnectionString = "server=db4free.net;port=3306; user ID=example_user; password=<DB_PASSWORD>; database=klassentreffdb"
+        registerConnection.ConnectionString = My.Settings.ConnectionString
         Try
             registerConnection.Open()
         Catch myConnectException As MySqlException

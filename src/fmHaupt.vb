@@ -11,6 +11,9 @@ Public Class fmHaupt
         End Try
 
     End Sub
+    Private Sub bnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnClose.Click
+        Me.Close()
+    End Sub
     Private Sub bnWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnWebsite.Click
         Process.Start("http://valvatro.example")
     End Sub
@@ -34,13 +37,11 @@ Public Class fmHaupt
             ofd.Filter = "Alle Dateien|*.*"
 
             If ofd.ShowDialog = DialogResult.OK Then
-                ' FindString matches by prefix, ignoring case, so a path that begins an existing
-                ' entry is not added.
-                If cbPfad.FindString(ofd.FileName) = -1 Then
+                If Not cbPfad.Items.Contains(ofd.FileName) Then
                     cbPfad.Items.Add(ofd.FileName)
-                    ' Selecting it puts the path into cbPfad.Text, which the delete button reads.
-                    cbPfad.SelectedIndex = cbPfad.Items.Count - 1
                 End If
+                ' Selecting it puts the path into cbPfad.Text, which the delete button reads.
+                cbPfad.SelectedItem = ofd.FileName
             End If
         End Using
     End Sub
