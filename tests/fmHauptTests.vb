@@ -28,7 +28,7 @@ Public Class fmHauptTests
     End Sub
 
     <Fact>
-    Public Sub LinksTurnWhileTheMouseIsOverThem()
+    Public Sub LinksTurnWhiteWhileTheMouseIsOverThem()
         Dim form = ShowMain()
         For Each link As Label In {form.bnWebsite, form.bnHelp}
             Raise("OnMouseEnter", link)
