@@ -9,7 +9,12 @@ Public Class Login
         sqlConnection = New MySqlConnection     'Neues Connection Objekt wird erstellt
         'Die MySQL-Server verbindung wird aufgebaut
         sqlConnection.ConnectionString = My.Settings.ConnectionString
-        sqlConnection.Open()
+        Try
+            sqlConnection.Open()
+        Catch myConnectException As MySqlException
+            lbVerbindung.Text = "Error connecting to database"
+            Exit Sub
+        End Try
         Dim dataAdapter As New MySqlDataAdapter
         Dim command As MySqlCommand
         Dim dataReader As MySqlDataReader
@@ -31,6 +36,7 @@ Public Class Login
             fmHaupt.Show()
             Me.Close()
         End If
+        sqlConnection.Close()
 
 
     End Sub
@@ -82,11 +88,13 @@ Public Class Login
 
         If dataReader.HasRows <> 0 Then
             lbVerbindung.Text = "Der Benutzer existiert bereits"
+            registerConnection.Close()
             Exit Sub
         End If
 
         If password.Text = "" Then
             lbVerbindung.Text = "Bitte geben sie ein Password ein!"
+            registerConnection.Close()
             Exit Sub
         End If
         registerConnection.Close()
@@ -104,6 +112,7 @@ Public Class Login
         command.Parameters.AddWithValue("@email", email.Text)
         mySqlDataAdapterInsert.SelectCommand = command
         dataReader = command.ExecuteReader
+        registerConnection.Close()
         lbVerbindung.Text = "Der Account wurde angelegt"
 
     End Sub

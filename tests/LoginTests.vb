@@ -22,13 +22,23 @@ Public Class LoginTests
         form.bnFetigstellen.PerformClick()
     End Sub
 
-    Private Shared Function RowsFor(name As String) As Long
+    Private Shared Function Count(sql As String, name As String) As Long
         Using connection As New MySqlConnection(Global.FileDeleter.My.MySettings.Default.ConnectionString)
             connection.Open()
-            Dim command As New MySqlCommand("SELECT COUNT(*) FROM Users WHERE Username = @username", connection)
+            Dim command As New MySqlCommand(sql, connection)
             command.Parameters.AddWithValue("@username", name)
             Return CLng(command.ExecuteScalar())
         End Using
+    End Function
+
+    Private Shared Function RowsFor(name As String) As Long
+        Return Count("SELECT COUNT(*) FROM Users WHERE Username = @username", name)
+    End Function
+
+    Private Shared Function OpenConnections() As Long
+        ' Server connections of the program's database user, the pooled one of this count included.
+        Return Count("SELECT COUNT(*) FROM information_schema.PROCESSLIST WHERE USER = @username",
+                     New MySqlConnectionStringBuilder(Global.FileDeleter.My.MySettings.Default.ConnectionString).UserID)
     End Function
 
     Private Shared Function NewName() As String
@@ -59,6 +69,7 @@ Public Class LoginTests
     Public Sub RegisterAddsTheUserOnce()
         Dim form = ShowLogin()
         Dim name = NewName()
+        Dim connections = OpenConnections()
         Register(form, name, "geheim")
         Assert.Equal("Der Account wurde angelegt", form.lbVerbindung.Text)
         Assert.Equal(1L, RowsFor(name))
@@ -66,6 +77,7 @@ Public Class LoginTests
         Register(form, name, "anders")
         Assert.Equal("Der Benutzer existiert bereits", form.lbVerbindung.Text)
         Assert.Equal(1L, RowsFor(name))
+        Assert.Equal(connections, OpenConnections())
         form.Close()
     End Sub
 
@@ -73,9 +85,11 @@ Public Class LoginTests
     Public Sub RegisterWithoutPasswordIsRefused()
         Dim form = ShowLogin()
         Dim name = NewName()
+        Dim connections = OpenConnections()
         Register(form, name, "")
         Assert.Equal("Bitte geben sie ein Password ein!", form.lbVerbindung.Text)
         Assert.Equal(0L, RowsFor(name))
+        Assert.Equal(connections, OpenConnections())
         form.Close()
     End Sub
 
@@ -84,6 +98,7 @@ Public Class LoginTests
         Dim form = ShowLogin()
         Dim name = NewName()
         Register(form, name, "geheim")
+        Dim connections = OpenConnections()
 
         form.UsernameTextBox.Text = name
         form.PasswordTextBox.Text = "falsch"
@@ -98,6 +113,25 @@ Public Class LoginTests
         Assert.True(form.IsDisposed)
         Dim main = Assert.Single(Application.OpenForms.OfType(Of fmHaupt)())
         Assert.True(main.Visible)
+        Assert.Equal(connections, OpenConnections())
         main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LoginAndRegisterShowAnErrorWithoutTheServer()
+        Dim settings = Global.FileDeleter.My.MySettings.Default
+        Dim reachable = settings.ConnectionString
+        settings("ConnectionString") = New MySqlConnectionStringBuilder(reachable) With {.Port = 1}.ConnectionString
+        Try
+            Dim form = ShowLogin()
+            form.OK.PerformClick()
+            Assert.Equal("Error connecting to database", form.lbVerbindung.Text)
+            form.lbVerbindung.Text = ""
+            Register(form, NewName(), "geheim")
+            Assert.Equal("Error connecting to database", form.lbVerbindung.Text)
+            form.Close()
+        Finally
+            settings("ConnectionString") = reachable
+        End Try
     End Sub
 End Class

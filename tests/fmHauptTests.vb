@@ -10,13 +10,34 @@ Public Class fmHauptTests
         GetType(Control).GetMethod(eventMethod, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {EventArgs.Empty})
     End Sub
 
+    Private Shared Sub Pick(form As fmHaupt, file As String)
+        ' Fills the open dialog's file name box and accepts it once the dialog is up.
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+                If dialog Is Nothing Then Return
+                timer.Stop()
+                dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                dialog.AcceptButton.PerformClick()
+            End Sub
+        timer.Start()
+        form.Button1.PerformClick()
+    End Sub
+
     <Fact>
-    Public Sub DeleteRemovesTheFileInThePath()
-        Dim picked = Path.GetTempFileName()
+    Public Sub DeleteRemovesThePickedFileNotOneItPrefixes()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Dim picked = Path.Combine(folder, "a.txt")
+        For Each file In {picked & ".bak", picked}
+            IO.File.WriteAllText(file, "")
+        Next
         Dim form = ShowMain()
-        form.cbPfad.Text = picked
+        Pick(form, picked & ".bak")
+        Pick(form, picked)
         form.bnLoeschen.PerformClick()
-        Assert.False(File.Exists(picked))
+        Assert.False(IO.File.Exists(picked))
+        Assert.True(IO.File.Exists(picked & ".bak"))
         form.Close()
     End Sub
 
