@@ -40,7 +40,7 @@ Partial Class Login
         Me.bnRegister = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.lbVerbindung = New System.Windows.Forms.Label()
-        Me.bnFetigstellen = New System.Windows.Forms.Button()
+        Me.bnFertigstellen = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.username = New System.Windows.Forms.TextBox()
         Me.password = New System.Windows.Forms.TextBox()
@@ -127,7 +127,7 @@ Partial Class Login
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.username)
         Me.GroupBox1.Controls.Add(Me.Label1)
-        Me.GroupBox1.Controls.Add(Me.bnFetigstellen)
+        Me.GroupBox1.Controls.Add(Me.bnFertigstellen)
         Me.GroupBox1.Location = New System.Drawing.Point(12, 237)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(428, 203)
@@ -144,14 +144,14 @@ Partial Class Login
         Me.lbVerbindung.TabIndex = 9
         Me.lbVerbindung.Text = "Label1"
         '
-        'bnFetigstellen
+        'bnFertigstellen
         '
-        Me.bnFetigstellen.Location = New System.Drawing.Point(347, 174)
-        Me.bnFetigstellen.Name = "bnFetigstellen"
-        Me.bnFetigstellen.Size = New System.Drawing.Size(75, 23)
-        Me.bnFetigstellen.TabIndex = 0
-        Me.bnFetigstellen.Text = "&Fertigstellen"
-        Me.bnFetigstellen.UseVisualStyleBackColor = True
+        Me.bnFertigstellen.Location = New System.Drawing.Point(347, 174)
+        Me.bnFertigstellen.Name = "bnFertigstellen"
+        Me.bnFertigstellen.Size = New System.Drawing.Size(75, 23)
+        Me.bnFertigstellen.TabIndex = 0
+        Me.bnFertigstellen.Text = "&Fertigstellen"
+        Me.bnFertigstellen.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -237,7 +237,7 @@ Partial Class Login
     Friend WithEvents bnRegister As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents lbVerbindung As System.Windows.Forms.Label
-    Friend WithEvents bnFetigstellen As System.Windows.Forms.Button
+    Friend WithEvents bnFertigstellen As System.Windows.Forms.Button
     Friend WithEvents email As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents password As System.Windows.Forms.TextBox

@@ -61,7 +61,7 @@ Public Class Login
         End If
     End Sub
 
-    Private Sub bnFetigstellen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnFetigstellen.Click
+    Private Sub bnFertigstellen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnFertigstellen.Click
         'Sub für das Erstellen des Benutzerkontos
         Dim registerConnection As New MySqlConnection        'Neues Connection Objekt wird erstellt
         'Die MySQL-Server verbindung wird aufgebaut

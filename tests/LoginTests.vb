@@ -19,7 +19,7 @@ Public Class LoginTests
         form.username.Text = name
         form.password.Text = password
         form.email.Text = name & "@example.org"
-        form.bnFetigstellen.PerformClick()
+        form.bnFertigstellen.PerformClick()
     End Sub
 
     Private Shared Function Count(sql As String, name As String) As Long
