@@ -28,7 +28,7 @@ Partial Class fmHaupt
         Me.bnWebsite = New System.Windows.Forms.Label()
         Me.bnHelp = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.bnDurchsuchen = New System.Windows.Forms.Button()
         Me.cbPfad = New System.Windows.Forms.ComboBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
@@ -80,15 +80,15 @@ Partial Class fmHaupt
         Me.Label3.TabIndex = 7
         Me.Label3.Text = "V0.2"
         '
-        'Button1
+        'bnDurchsuchen
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(310, 173)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(29, 23)
-        Me.Button1.TabIndex = 8
-        Me.Button1.Text = "&..."
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.bnDurchsuchen.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.bnDurchsuchen.Location = New System.Drawing.Point(310, 173)
+        Me.bnDurchsuchen.Name = "bnDurchsuchen"
+        Me.bnDurchsuchen.Size = New System.Drawing.Size(29, 23)
+        Me.bnDurchsuchen.TabIndex = 8
+        Me.bnDurchsuchen.Text = "&..."
+        Me.bnDurchsuchen.UseVisualStyleBackColor = True
         '
         'cbPfad
         '
@@ -114,7 +114,7 @@ Partial Class fmHaupt
         Me.ClientSize = New System.Drawing.Size(347, 304)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cbPfad)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.bnDurchsuchen)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.bnHelp)
         Me.Controls.Add(Me.bnWebsite)
@@ -134,7 +134,7 @@ Partial Class fmHaupt
     Friend WithEvents bnWebsite As System.Windows.Forms.Label
     Friend WithEvents bnHelp As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents bnDurchsuchen As System.Windows.Forms.Button
     Friend WithEvents cbPfad As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
 

@@ -32,7 +32,7 @@ Public Class fmHaupt
     Private Sub bnHelp_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnHelp.MouseLeave
         bnHelp.ForeColor = Color.Black
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub bnDurchsuchen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnDurchsuchen.Click
         Using ofd As New OpenFileDialog
             ofd.Filter = "Alle Dateien|*.*"
 

@@ -22,7 +22,7 @@ Public Class fmHauptTests
                 dialog.AcceptButton.PerformClick()
             End Sub
         timer.Start()
-        form.Button1.PerformClick()
+        form.bnDurchsuchen.PerformClick()
     End Sub
 
     <Fact>
