@@ -1,5 +1,4 @@
 Imports MySql.Data.MySqlClient
-Imports MySql.Data
 
 Public Class Login
     Private sqlConnection As MySqlConnection
@@ -15,7 +14,6 @@ Public Class Login
             lbVerbindung.Text = "Error connecting to database"
             Exit Sub
         End Try
-        Dim dataAdapter As New MySqlDataAdapter
         Dim command As MySqlCommand
         Dim dataReader As MySqlDataReader
 
@@ -26,7 +24,6 @@ Public Class Login
         command.Parameters.AddWithValue("@username", UsernameTextBox.Text)
         command.Parameters.AddWithValue("@password", PasswordTextBox.Text)
 
-        dataAdapter.SelectCommand = command
         dataReader = command.ExecuteReader
         If dataReader.HasRows = 0 Then
             'Verbindung fehlerhaft
@@ -73,7 +70,6 @@ Public Class Login
             Exit Sub
         End Try
 
-        Dim dataAdapter As New MySqlDataAdapter
         Dim mysqlString As String = "SELECT * From Users WHERE Username= @username"
 
         Dim command As New MySqlCommand()
@@ -81,7 +77,6 @@ Public Class Login
         command.CommandText = mysqlString
         command.Parameters.AddWithValue("@username", username.Text)
 
-        dataAdapter.SelectCommand = command
         Dim dataReader As MySqlDataReader
 
         dataReader = command.ExecuteReader
@@ -101,7 +96,6 @@ Public Class Login
 
         registerConnection.Open()
 
-        Dim mySqlDataAdapterInsert As New MySqlDataAdapter
         Dim mysqlStringInsert As String = "INSERT INTO Users (Username, Password, email) VALUES (@username, @password, @email)"
 
         command.Connection = registerConnection
@@ -110,7 +104,6 @@ Public Class Login
         command.Parameters.AddWithValue("@username", username.Text)
         command.Parameters.AddWithValue("@password", password.Text)
         command.Parameters.AddWithValue("@email", email.Text)
-        mySqlDataAdapterInsert.SelectCommand = command
         dataReader = command.ExecuteReader
         registerConnection.Close()
         lbVerbindung.Text = "Der Account wurde angelegt"
