@@ -25,7 +25,7 @@ Public Class Login
         command.Parameters.AddWithValue("@password", PasswordTextBox.Text)
 
         dataReader = command.ExecuteReader
-        If dataReader.HasRows = 0 Then
+        If Not dataReader.HasRows Then
             'Verbindung fehlerhaft
             lbVerbindung.Text = "Fehlerhafte verbindung"
         Else
@@ -81,7 +81,7 @@ Public Class Login
 
         dataReader = command.ExecuteReader
 
-        If dataReader.HasRows <> 0 Then
+        If dataReader.HasRows Then
             lbVerbindung.Text = "Der Benutzer existiert bereits"
             registerConnection.Close()
             Exit Sub
